@@ -1,0 +1,4 @@
+Partial Class browser
+    Inherits System.Windows.Forms.Form
+
+End Class
