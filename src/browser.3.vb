@@ -18,6 +18,7 @@ Partial Class browser
         Garmetra_New.Visible = False
         Garmetra_Features.Visible = False
         Garmetra_Print.Visible = False
+        Garmetra_Notes.Visible = False
     End Sub
 
     Private Sub Button8_Click(ByVal sender As Object, ByVal e As EventArgs)
@@ -335,6 +336,7 @@ Partial Class browser
         Garmetra_New.Visible = False
         Garmetra_Features.Visible = False
         Garmetra_Print.Visible = False
+        Garmetra_Notes.Visible = False
     End Sub
 
     Private Sub Button44_Click(ByVal sender As Object, ByVal e As EventArgs)

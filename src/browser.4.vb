@@ -275,7 +275,7 @@ Partial Public Class browser
         ' first control added to this panel.
         Dim t As TabItem = TabControl1.CreateTab("Testing The Speed Please Wait ....")
         Dim p As TabControlPanel = DirectCast(t.AttachedControl, TabControlPanel)
-        Dim test As New System.Windows.Forms.WebBrowser
+        Dim test As New WebBrowser
         test.Dock = System.Windows.Forms.DockStyle.Fill
         p.Controls.Add(test)
         ' The tab is selected before the next line, because that line reaches the browser through
