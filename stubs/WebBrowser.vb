@@ -62,7 +62,8 @@ Namespace PageEngine
             Load(Visited(position))
         End Sub
 
-        Public Overrides Sub Refresh()
+        ''' <summary>Loads the page again. It shadows Control.Refresh, which Mono calls to repaint.</summary>
+        Public Shadows Sub Refresh()
             If position >= 0 Then Load(Visited(position))
         End Sub
 
@@ -92,7 +93,7 @@ Namespace PageEngine
                 source = e.Result
                 _DocumentTitle = WebUtility.HtmlDecode(Regex.Match(source, "<title[^>]*>(.*?)</title>", RegexOptions.IgnoreCase Or RegexOptions.Singleline).Groups(1).Value.Trim())
                 Dim text As String = Regex.Replace(source, "<(script|style|title)[^>]*>.*?</\1>", "", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
-                text = Regex.Replace(text, "<(br|p|div|h\d|li|tr)\b[^>]*>", vbCrLf, RegexOptions.IgnoreCase)
+                text = Regex.Replace(text, "</?(br|p|div|h\d|li|tr)\b[^>]*>", vbCrLf, RegexOptions.IgnoreCase)
                 View.Text = WebUtility.HtmlDecode(Regex.Replace(Regex.Replace(text, "<[^>]*>", ""), "\s*\n\s*", vbCrLf)).Trim()
             Else
                 source = ""

@@ -3,9 +3,23 @@
 ''' a test wait for the loop and answer the dialogs the program opens.
 ''' </summary>
 Public Module Ui
+    ''' <summary>Addresses of other hosts that the tests ask for; a page of this machine answers them.</summary>
+    Private ReadOnly Outside As String() = {"https://www.google.com.eg/", "http://www.bing.com/", "http://www.speedtest.net/", "http://www.typed.example/", "http://www.typed.com/"}
+
+    Private Class AnsweredHere
+        Implements IWebRequestCreate
+
+        Public Function Create(ByVal uri As Uri) As WebRequest Implements IWebRequestCreate.Create
+            Return WebRequest.Create(Page("answered"))
+        End Function
+    End Class
+
     Private ReadOnly MessageLoop As Control = StartLoop()
 
     Private Function StartLoop() As Control
+        For Each address As String In Outside
+            WebRequest.RegisterPrefix(address, New AnsweredHere())
+        Next
         Dim ready As New ManualResetEvent(False)
         Dim marshal As Control = Nothing
         Dim thread As New Thread(Sub()
@@ -108,6 +122,7 @@ Public Module Ui
                                    End Sub
             watch.Start()
             action()
+            WaitFor(Function() seen IsNot Nothing)
         End Using
         Return seen
     End Function
