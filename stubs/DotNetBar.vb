@@ -116,8 +116,63 @@ Namespace DevComponents.DotNetBar.Keyboard
     Public Class TouchKeyboard
     End Class
 
+    ''' <summary>
+    ''' An on-screen keyboard. A click on a key types it into the control that has the focus; the
+    ''' keyboard takes no focus itself, so the typing goes on where it was.
+    ''' </summary>
     Public Class KeyboardControl
         Inherits Control
+
+        Private Const WM_KEYDOWN As Integer = &H100
+        Private Shared ReadOnly Rows As String() = {"1234567890-", "qwertyuiop/", "asdfghjkl:", "zxcvbnm."}
+
+        Public Sub New()
+            SetStyle(ControlStyles.Selectable, False)
+            SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer, True)
+        End Sub
+
+        ''' <summary>Each key: its caption, the character it types, and where it stands.</summary>
+        Private Iterator Function Keys() As IEnumerable(Of Tuple(Of String, String, Rectangle))
+            Dim w As Integer = Width \ 12, h As Integer = Height \ 5
+            For r As Integer = 0 To Rows.Length - 1
+                For c As Integer = 0 To Rows(r).Length - 1
+                    Yield Tuple.Create(Rows(r)(c).ToString(), Rows(r)(c).ToString(), New Rectangle(c * w + r * w \ 2, r * h, w, h))
+                Next
+            Next
+            Yield Tuple.Create("Back", vbBack, New Rectangle(11 * w, 0, w, h))
+            Yield Tuple.Create("Enter", vbCr, New Rectangle(11 * w, 2 * h, w, h))
+            Yield Tuple.Create("Space", " ", New Rectangle(2 * w, 4 * h, 8 * w, h))
+        End Function
+
+        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+            For Each key As Tuple(Of String, String, Rectangle) In Keys()
+                e.Graphics.FillRectangle(Brushes.White, key.Item3)
+                e.Graphics.DrawRectangle(Pens.Gray, key.Item3)
+                TextRenderer.DrawText(e.Graphics, key.Item1, Font, key.Item3, Color.Black)
+            Next
+        End Sub
+
+        Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+            MyBase.OnMouseDown(e)
+            Dim key As Tuple(Of String, String, Rectangle) = Keys().FirstOrDefault(Function(k) k.Item3.Contains(e.Location))
+            Dim target As Control = FindForm()
+            While TypeOf target Is ContainerControl AndAlso CType(target, ContainerControl).ActiveControl IsNot Nothing
+                target = CType(target, ContainerControl).ActiveControl
+            End While
+            If key Is Nothing OrElse Not (TypeOf target Is TextBoxBase OrElse TypeOf target Is ComboBox) Then Return
+            Dim edit As Object = target
+            If key.Item2 = vbCr Then
+                target.WindowTarget.OnMessage(Message.Create(target.Handle, WM_KEYDOWN, New IntPtr(Windows.Forms.Keys.Enter), IntPtr.Zero))
+            ElseIf key.Item2 = vbBack Then
+                If edit.SelectionLength = 0 AndAlso edit.SelectionStart > 0 Then
+                    edit.SelectionStart -= 1
+                    edit.SelectionLength = 1
+                End If
+                edit.SelectedText = ""
+            Else
+                edit.SelectedText = key.Item2
+            End If
+        End Sub
     End Class
 
 End Namespace
