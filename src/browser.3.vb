@@ -454,6 +454,8 @@ Partial Class browser
         Dim browserControl As New WebBrowser()
         browserControl.Dock = DockStyle.Fill
         tabPanel.Controls.Add(browserControl)
+        AddHandler browserControl.DocumentCompleted, AddressOf Done
+        AddHandler browserControl.ProgressChanged, AddressOf Loading
         TabControl1.SelectedTab = newTab
         ComboBoxEx1.Text = ""
         Garmetra_CLose.Visible = False

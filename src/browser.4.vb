@@ -278,6 +278,8 @@ Partial Public Class browser
         Dim test As New WebBrowser
         test.Dock = System.Windows.Forms.DockStyle.Fill
         p.Controls.Add(test)
+        AddHandler test.DocumentCompleted, AddressOf Done
+        AddHandler test.ProgressChanged, AddressOf Loading
         ' The tab is selected before the next line, because that line reaches the browser through
         ' SelectedTab.
         Me.TabControl1.SelectedTab = t

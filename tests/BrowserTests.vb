@@ -49,6 +49,9 @@ Public Class BrowserTests
                            Dim added As TabItem = tabs.SelectedTab
                            Assert.Equal("about:Blank", added.Text)
                            Assert.IsType(Of PageEngine.WebBrowser)(added.AttachedControl.Controls(0))
+                           window.ComboBoxEx1.Text = Ui.Page("in-new-tab")
+                           window.ButtonX22.PerformClick()
+                           Ui.WaitFor(Function() added.Text = "in-new-tab")
 
                            window.MenuButton.PerformClick()
                            Hover(window.Button30)

@@ -143,6 +143,7 @@ Public Class PageTests
                            window.ButtonX17.PerformClick()
                            Assert.Equal("Testing The Speed Please Wait ....", window.TabControl1.SelectedTab.Text)
                            WaitForUrl(window, "http://www.speedtest.net/")
+                           Ui.WaitFor(Function() window.TabControl1.SelectedTab.Text = "answered")
                        End Sub)
     End Sub
 
