@@ -14,10 +14,20 @@ Namespace DevComponents.DotNetBar
     Public Class TabItem
         Private caption As String = ""
         Private shown As Boolean = True
+        Private panel As Control
         Friend Owner As TabControl
 
-        Public Property AttachedControl As Control
         Public Property CloseButtonVisible As Boolean = True
+
+        Public Property AttachedControl As Control
+            Get
+                Return panel
+            End Get
+            Set(ByVal value As Control)
+                panel = value
+                If Owner IsNot Nothing Then Owner.RecalcLayout()
+            End Set
+        End Property
 
         Public Property Text As String
             Get

@@ -185,8 +185,9 @@ Public Class BrowserTests
                            Dim buttons As Button() = {window.Button37, window.Button42, window.Button43, window.Button38, window.Button40, window.Button34, window.Button14}
                            Dim titles As String() = {"Features", "History", "Bookmarks", "Developer", "Downloader", "Media", "Screenshot"}
                            For i As Integer = 0 To buttons.Length - 1
+                               Dim title As String = titles(i)
                                buttons(i).PerformClick()
-                               Assert.Contains(Application.OpenForms.Cast(Of Form)(), Function(f) f.Visible AndAlso f.Text = titles(i))
+                               Assert.Contains(Application.OpenForms.Cast(Of Form)(), Function(f) f.Visible AndAlso f.Text = title)
                            Next
                        End Sub)
     End Sub
@@ -201,7 +202,8 @@ Public Class BrowserTests
                                Dim setting As String = New String("I"c, n)
                                Atomic_Web_Browser.My.Settings(setting) = "kept " & n
                                buttons(n - 1).PerformClick()
-                               Dim note As Form = Application.OpenForms.Cast(Of Form)().Single(Function(f) f.Text = "Notes N" & n)
+                               Dim caption As String = "Notes N" & n
+                               Dim note As Form = Application.OpenForms.Cast(Of Form)().Single(Function(f) f.Text = caption)
                                Dim text As RichTextBox = Ui.Named(note, "RichTextBox1")
                                Assert.Equal("kept " & n, text.Text)
                                text.Text = "written " & n
