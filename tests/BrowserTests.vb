@@ -127,15 +127,10 @@ Public Class BrowserTests
                        End Sub)
     End Sub
 
-    Private Shared Sub OpenSettings(ByVal window As browser)
-        window.Settings.Visible = True
-        window.TabControl1.SelectedTab = window.Settings
-    End Sub
-
     <Fact>
     Public Sub HomePageIsSavedWithAMessageAndResetToTheDefault()
         Ui.WithBrowser(Sub(window)
-                           OpenSettings(window)
+                           Ui.OpenSettings(window)
                            window.TextBoxX5.Text = "www.mine.example"
                            Assert.Equal("Done .. Current Hompage : www.mine.example", Ui.Answering(Sub() window.Button19.PerformClick()).Split({": "}, 2, StringSplitOptions.None)(1))
                            Assert.Equal("www.mine.example", Atomic_Web_Browser.My.Settings.HomePage)
@@ -148,7 +143,7 @@ Public Class BrowserTests
     <Fact>
     Public Sub SearchEngineIsChosenByItsButtonAndSearchModeShowsTheSearchBox()
         Ui.WithBrowser(Sub(window)
-                           OpenSettings(window)
+                           Ui.OpenSettings(window)
                            Assert.Equal("https://www.google.com.eg/#q=", Atomic_Web_Browser.My.Settings.Search)
                            window.RadioButton11.PerformClick()
                            Assert.Equal("http://en.wikipedia.org/w/index.php?search=", Atomic_Web_Browser.My.Settings.Search)
@@ -165,7 +160,7 @@ Public Class BrowserTests
     <Fact>
     Public Sub DownloadFolderIsBrowsedForAndReset()
         Ui.WithBrowser(Sub(window)
-                           OpenSettings(window)
+                           Ui.OpenSettings(window)
                            Assert.Equal("C:/", window.TextBoxX4.Text)
                            window.FolderBrowserDialog1.SelectedPath = Path.GetTempPath()
                            Ui.Answering(Sub() window.Button17.PerformClick(),

@@ -78,8 +78,7 @@ Public Class PageTests
                            Dim history As ListBox = Atomic_Web_Browser.My.Forms.History.ListBox1
                            Assert.EndsWith("   remembered - " & page, history.Items.Cast(Of String)().Last())
                            Assert.Equal(history.Items.Cast(Of String)().Last(), Atomic_Web_Browser.My.Settings.History)
-                           window.Settings.Visible = True
-                           window.TabControl1.SelectedTab = window.Settings
+                           Ui.OpenSettings(window)
                            window.ButtonX15.PerformClick()
                            Assert.Empty(history.Items)
                        End Sub)
@@ -106,8 +105,7 @@ Public Class PageTests
     <Fact>
     Public Sub SearchBoxSearchesWithTheChosenEngineAndGoLoadsTheAddress()
         Ui.WithBrowser(Sub(window)
-                           window.Settings.Visible = True
-                           window.TabControl1.SelectedTab = window.Settings
+                           Ui.OpenSettings(window)
                            window.RadioButton12.PerformClick()
                            Ui.Raise(window.SwitchButton5, "OnClick")
                            window.TabControl1.SelectedTab = window.Add
@@ -125,8 +123,7 @@ Public Class PageTests
     Public Sub HomeLoadsTheHomePageSavedInSettings()
         Ui.WithBrowser(Sub(window)
                            Dim page As String = Ui.Page("saved-home")
-                           window.Settings.Visible = True
-                           window.TabControl1.SelectedTab = window.Settings
+                           Ui.OpenSettings(window)
                            window.TextBoxX5.Text = page
                            Ui.Answering(Sub() window.Button19.PerformClick())
                            window.TabControl1.SelectedTab = window.Add
@@ -138,8 +135,7 @@ Public Class PageTests
     <Fact>
     Public Sub SpeedTestOpensATabThatLoadsTheSpeedTestPage()
         Ui.WithBrowser(Sub(window)
-                           window.Settings.Visible = True
-                           window.TabControl1.SelectedTab = window.Settings
+                           Ui.OpenSettings(window)
                            window.ButtonX17.PerformClick()
                            Assert.Equal("Testing The Speed Please Wait ....", window.TabControl1.SelectedTab.Text)
                            WaitForUrl(window, "http://www.speedtest.net/")

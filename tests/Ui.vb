@@ -74,6 +74,12 @@ Public Module Ui
         Return New Uri(file).ToString()
     End Function
 
+    ''' <summary>Shows the Settings tab of a browser window and selects it.</summary>
+    Public Sub OpenSettings(ByVal window As browser)
+        window.Settings.Visible = True
+        window.TabControl1.SelectedTab = window.Settings
+    End Sub
+
     ''' <summary>The page engine in the selected tab of a browser window.</summary>
     Public Function Engine(ByVal window As browser) As PageEngine.WebBrowser
         Return CType(window.TabControl1.SelectedTab.AttachedControl.Controls(0), PageEngine.WebBrowser)
