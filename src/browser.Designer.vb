@@ -705,7 +705,6 @@ Partial Class browser
         Me.RadioButton14.Location = New System.Drawing.Point(10, 56)
         Me.RadioButton14.Size = New System.Drawing.Size(120, 22)
         Me.RadioButton14.Text = "Google"
-        Me.RadioButton14.Checked = True
         Me.RadioButton14.Name = "RadioButton14"
         '
         'RadioButton13

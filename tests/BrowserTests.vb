@@ -26,7 +26,6 @@ Public Class BrowserTests
                        Assert.False(window.Settings.Visible)
                        Ui.WaitFor(Function() Ui.Engine(window).Url IsNot Nothing)
                        Assert.Equal(Atomic_Web_Browser.My.Settings.HomePage, Ui.Engine(window).Url.ToString())
-                       Assert.True(app.SaveMySettingsOnExit)
                    Finally
                        window.Close()
                    End Try
@@ -138,6 +137,28 @@ Public Class BrowserTests
                            Assert.Equal("WWW.StartPage.example", window.TextBoxX5.Text)
                            Assert.Equal("WWW.StartPage.example", Atomic_Web_Browser.My.Settings.HomePage)
                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SavedHomePageAndSearchEngineAreKeptWhenTheProgramShutsDown()
+        Dim saved As String = "www.saved" & Date.Now.Ticks & ".example"
+        Try
+            Ui.WithBrowser(Sub(window)
+                               Ui.OpenSettings(window)
+                               window.TextBoxX5.Text = saved
+                               Ui.Answering(Sub() window.Button19.PerformClick())
+                               window.RadioButton12.PerformClick()
+                           End Sub)
+            Ui.Run(Sub()
+                       GetType(ApplicationServices.WindowsFormsApplicationBase).GetMethod("OnShutdown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Atomic_Web_Browser.My.Application, Nothing)
+                       Atomic_Web_Browser.My.Settings.Reload()
+                       Assert.Equal(saved, Atomic_Web_Browser.My.Settings.HomePage)
+                       Call New browser().Dispose()
+                       Assert.Equal("http://www.bing.com/search?q=", Atomic_Web_Browser.My.Settings.Search)
+                   End Sub)
+        Finally
+            Atomic_Web_Browser.My.Settings.Reset()
+        End Try
     End Sub
 
     <Fact>
