@@ -139,10 +139,30 @@ Public Class BrowserTests
                        End Sub)
     End Sub
 
+    ''' <summary>Raises the application's Shutdown, which saves the settings, and loads them again.</summary>
+    Private Shared Sub ShutDown()
+        GetType(ApplicationServices.WindowsFormsApplicationBase).GetMethod("OnShutdown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Atomic_Web_Browser.My.Application, Nothing)
+        Atomic_Web_Browser.My.Settings.Reload()
+    End Sub
+
     <Fact>
-    Public Sub SavedHomePageAndSearchEngineAreKeptWhenTheProgramShutsDown()
+    Public Sub DefaultOrSavedHomePageAndSearchEngineAreKeptWhenTheProgramShutsDown()
         Dim saved As String = "www.saved" & Date.Now.Ticks & ".example"
         Try
+            Ui.Run(Sub()
+                       'A new user, with no settings stored by earlier runs, chooses nothing.
+                       Dim local As String = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
+                       For Each stored As String In Directory.GetDirectories(local).SelectMany(Function(company) Directory.GetDirectories(company, "AtomicWebBrowser.Tests_*"))
+                           Directory.Delete(stored, True)
+                       Next
+                       Atomic_Web_Browser.My.Settings.Reload()
+                       Dim window As New browser()
+                       window.Show()
+                       window.Close()
+                       ShutDown()
+                       Assert.Equal("www.homepage.example", Atomic_Web_Browser.My.Settings.HomePage)
+                       Assert.Equal("https://www.google.com.eg/#q=", Atomic_Web_Browser.My.Settings.Search)
+                   End Sub)
             Ui.WithBrowser(Sub(window)
                                Ui.OpenSettings(window)
                                window.TextBoxX5.Text = saved
@@ -150,8 +170,7 @@ Public Class BrowserTests
                                window.RadioButton12.PerformClick()
                            End Sub)
             Ui.Run(Sub()
-                       GetType(ApplicationServices.WindowsFormsApplicationBase).GetMethod("OnShutdown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Atomic_Web_Browser.My.Application, Nothing)
-                       Atomic_Web_Browser.My.Settings.Reload()
+                       ShutDown()
                        Assert.Equal(saved, Atomic_Web_Browser.My.Settings.HomePage)
                        Call New browser().Dispose()
                        Assert.Equal("http://www.bing.com/search?q=", Atomic_Web_Browser.My.Settings.Search)

@@ -4,7 +4,7 @@
 ''' </summary>
 Public Module Ui
     ''' <summary>Addresses of other hosts that the tests ask for; a page of this machine answers them.</summary>
-    Private ReadOnly Outside As String() = {"https://www.google.com.eg/", "http://www.bing.com/", "http://www.speedtest.net/", "http://www.typed.example/", "http://www.typed.com/"}
+    Private ReadOnly Outside As String() = {"https://www.google.com.eg/", "http://www.bing.com/", "http://www.speedtest.net/", "http://www.typed.example/", "http://www.typed.com/", "http://www.homepage.example/"}
 
     Private Class AnsweredHere
         Implements IWebRequestCreate
