@@ -42,30 +42,30 @@ Partial Class browser
         ' Every tab created in this class gets exactly one child, a docked WebBrowser. Each
         ' handler reads that browser back as Controls(0) of the selected tab's panel, so adding
         ' another control to a tab panel ahead of the browser would break every one of these
-        ' casts.
-        CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).Navigate(ComboBoxEx1.Text)
+        ' casts. The Settings tab holds no browser, and the handlers leave it alone.
+        If TabControl1.SelectedTab IsNot Settings Then CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).Navigate(ComboBoxEx1.Text)
     End Sub
 
     Private Sub ButtonX1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonX1.Click
         ' Navigation is only attempted when the browser reports history in that direction.
-        If CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).CanGoBack Then CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).GoBack()
+        If TabControl1.SelectedTab IsNot Settings AndAlso CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).CanGoBack Then CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).GoBack()
     End Sub
 
     Private Sub ButtonX2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonX2.Click
-        If CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).CanGoForward Then CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).GoForward()
+        If TabControl1.SelectedTab IsNot Settings AndAlso CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).CanGoForward Then CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).GoForward()
     End Sub
 
     Private Sub ButtonX3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonX3.Click
-        CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).Refresh()
+        If TabControl1.SelectedTab IsNot Settings Then CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).Refresh()
     End Sub
 
     Private Sub ButtonX4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonX4.Click
-        CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).Stop()
+        If TabControl1.SelectedTab IsNot Settings Then CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).Stop()
     End Sub
 
     Private Sub ButtonX5_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonX5.Click
         ' The home page comes from the HomePage user setting.
-        CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).Navigate(My.Settings.HomePage)
+        If TabControl1.SelectedTab IsNot Settings Then CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).Navigate(My.Settings.HomePage)
     End Sub
 
     Private Sub Button7_Click(ByVal sender As Object, ByVal e As EventArgs)
@@ -86,6 +86,8 @@ Partial Class browser
     End Sub
 
     Private Sub ComboBoxEx1_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles ComboBoxEx1.KeyDown
+        ' The Settings tab holds no page, so the address box then has nothing to load into.
+        If TabControl1.SelectedTab Is Settings Then Return
         If e.KeyCode = Keys.F12 Then
             ComboBoxEx1.Text = "http://www." & ComboBoxEx1.Text & ".com"
             CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).Navigate(ComboBoxEx1.Text)
@@ -143,7 +145,8 @@ Partial Class browser
 
     Private Sub Loading(ByVal sender As Object, ByVal e As WebBrowserProgressChangedEventArgs)
         ' While a page loads, the refresh button is swapped for the stop button. Done swaps them
-        ' back, so these two handlers must stay paired.
+        ' back, so these two handlers must stay paired. Both show the selected tab's page alone.
+        If CType(sender, Control).Parent IsNot TabControl1.SelectedTab.AttachedControl Then Return
         ButtonX3.Visible = False
         ButtonX4.Visible = True
         Try
@@ -157,28 +160,32 @@ Partial Class browser
     End Sub
 
     Private Sub Done(ByVal sender As Object, ByVal e As WebBrowserDocumentCompletedEventArgs)
+        ' Every tab's browser raises this handler, so the page is the sender. The bookmark indicator,
+        ' the refresh and stop buttons and the address box show the selected tab alone, so a page
+        ' that completes in another tab leaves them as they are.
+        Dim shown As Boolean = CType(sender, Control).Parent Is TabControl1.SelectedTab.AttachedControl
         ' The bookmark indicator is only switched to its empty state here, when the loaded URL is
         ' not in the bookmarks list. Nothing in this handler shows the filled icon, so a
         ' bookmarked page keeps whichever icon was already showing.
-        If Not My.Forms.BookMarks.ListBox1.Items.Contains(CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).Url.ToString()) Then
+        If shown AndAlso Not My.Forms.BookMarks.ListBox1.Items.Contains(CType(sender, WebBrowser).Url.ToString()) Then
             Empty.Visible = True
             Full.Visible = False
         End If
-        ButtonX3.Visible = True
-        ButtonX4.Visible = False
+        If shown Then ButtonX3.Visible = True
+        If shown Then ButtonX4.Visible = False
         ' Every completed load appends its URL to the address dropdown, repeats included. The text
         ' is then set to the final URL, which can differ from what was typed after redirects.
-        ComboBoxEx1.Items.Add(CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).Url.ToString())
-        ComboBoxEx1.Text = CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).Url.ToString()
-        ' The tab title comes from the document title once loading completes. An empty title
+        ComboBoxEx1.Items.Add(CType(sender, WebBrowser).Url.ToString())
+        If shown Then ComboBoxEx1.Text = CType(sender, WebBrowser).Url.ToString()
+        ' The page's own tab takes the document title once loading completes. An empty title
         ' leaves the tab with empty text.
-        TabControl1.SelectedTab.Text = CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).DocumentTitle
+        CType(CType(sender, Control).Parent, DevComponents.DotNetBar.TabControlPanel).TabItem.Text = CType(sender, WebBrowser).DocumentTitle
         ' Any failure while writing history, for example a missing Document, is swallowed. History
         ' recording never interrupts the rest of the completion handling.
         Try
-            My.Forms.History.ListBox1.Items.Add(TimeOfDay.TimeOfDay.ToString() & "   " & CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).DocumentTitle & " - " & CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).Document.Url.ToString())
+            My.Forms.History.ListBox1.Items.Add(TimeOfDay.TimeOfDay.ToString() & "   " & CType(sender, WebBrowser).DocumentTitle & " - " & CType(sender, WebBrowser).Document.Url.ToString())
             ' The same history line is built again here and stored in the History setting.
-            My.Settings.History = Add.ItemData(TimeOfDay.TimeOfDay.ToString() & "   " & CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).DocumentTitle & " - " & CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).Document.Url.ToString())
+            My.Settings.History = Add.ItemData(TimeOfDay.TimeOfDay.ToString() & "   " & CType(sender, WebBrowser).DocumentTitle & " - " & CType(sender, WebBrowser).Document.Url.ToString())
             My.Forms.History.ListBox1.Text = My.Settings.History
         Catch ex As Exception
         End Try
@@ -253,6 +260,8 @@ Partial Class browser
         Dim browserControl As New WebBrowser()
         browserControl.Dock = DockStyle.Fill
         tabPanel.Controls.Add(browserControl)
+        AddHandler browserControl.DocumentCompleted, AddressOf Done
+        AddHandler browserControl.ProgressChanged, AddressOf Loading
         TabControl1.SelectedTab = newTab
         ' Navigation starts right after the tab is selected, so this tab is the one that the
         ' progress and completion handlers read.
@@ -466,12 +475,14 @@ Partial Class browser
     End Sub
 
     ''' <summary>
-    ''' This acts on the selected tab, read through SelectedTab, and afterwards closes all menus.
+    ''' This acts on the tab whose close button was clicked, the sender, and afterwards closes all
+    ''' menus.
     ''' </summary>
     Private Sub TabControl1_TabItemClose1(ByVal sender As Object, ByVal e As DevComponents.DotNetBar.TabStripActionEventArgs) Handles TabControl1.TabItemClose
-        Dim currentTab As DevComponents.DotNetBar.TabItem = TabControl1.SelectedTab
+        Dim currentTab As DevComponents.DotNetBar.TabItem = CType(sender, DevComponents.DotNetBar.TabItem)
         TabControl1.Tabs.Remove(currentTab)
         TabControl1.Controls.Remove(currentTab.AttachedControl)
+        currentTab.AttachedControl.Dispose()
         TabControl1.RecalcLayout()
         Garmetra_CLose.Visible = False
         Garmetra_New.Visible = False
@@ -503,6 +514,7 @@ Partial Class browser
         Dim currentTab As DevComponents.DotNetBar.TabItem = TabControl1.SelectedTab
         TabControl1.Tabs.Remove(currentTab)
         TabControl1.Controls.Remove(currentTab.AttachedControl)
+        currentTab.AttachedControl.Dispose()
         TabControl1.RecalcLayout()
         Garmetra_CLose.Visible = False
         Garmetra_New.Visible = False
@@ -512,7 +524,7 @@ Partial Class browser
     End Sub
 
     Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.Click
-        CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).ShowPrintDialog()
+        If TabControl1.SelectedTab IsNot Settings Then CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).ShowPrintDialog()
         Garmetra_CLose.Visible = False
         Garmetra_New.Visible = False
         Garmetra_Features.Visible = False
@@ -521,7 +533,7 @@ Partial Class browser
     End Sub
 
     Private Sub Button1_Click_4(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
-        CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).ShowPrintPreviewDialog()
+        If TabControl1.SelectedTab IsNot Settings Then CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).ShowPrintPreviewDialog()
         Garmetra_CLose.Visible = False
         Garmetra_New.Visible = False
         Garmetra_Features.Visible = False
@@ -530,7 +542,7 @@ Partial Class browser
     End Sub
 
     Private Sub Button3_Click_4(ByVal sender As Object, ByVal e As EventArgs) Handles Button3.Click
-        CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).ShowPageSetupDialog()
+        If TabControl1.SelectedTab IsNot Settings Then CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).ShowPageSetupDialog()
         Garmetra_CLose.Visible = False
         Garmetra_New.Visible = False
         Garmetra_Features.Visible = False

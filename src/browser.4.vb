@@ -66,11 +66,11 @@ Partial Public Class browser
 
     ''' <summary>
     ''' Controls(0) of the selected tab's panel must be a WebBrowser, as ButtonX17 builds it, or the
-    ''' CType throws InvalidCastException. The panels are hidden only after the modal dialog
-    ''' returns.
+    ''' CType throws InvalidCastException; the Settings tab, which holds none, is left alone. The
+    ''' panels are hidden only after the modal dialog returns.
     ''' </summary>
     Private Sub Button44_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button44.Click
-        CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).ShowSaveAsDialog()
+        If TabControl1.SelectedTab IsNot Settings Then CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).ShowSaveAsDialog()
         Garmetra_CLose.Visible = False
         Garmetra_New.Visible = False
         Garmetra_Features.Visible = False
@@ -82,7 +82,7 @@ Partial Public Class browser
     Private Sub Button46_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button46.Click
         ' Same precondition as Button44: the first control on the selected tab must be a
         ' WebBrowser.
-        CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).ShowPropertiesDialog()
+        If TabControl1.SelectedTab IsNot Settings Then CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).ShowPropertiesDialog()
         Garmetra_CLose.Visible = False
         Garmetra_New.Visible = False
         Garmetra_Features.Visible = False
@@ -314,7 +314,7 @@ Partial Public Class browser
 #Region "GO Button"
     Private Sub ButtonX22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX22.Click
         ' The combo text is handed to Navigate as typed.
-        CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).Navigate(ComboBoxEx1.Text)
+        If TabControl1.SelectedTab IsNot Settings Then CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).Navigate(ComboBoxEx1.Text)
     End Sub
 #End Region
 
@@ -322,9 +322,9 @@ Partial Public Class browser
 
     Private Sub ButtonX6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX6.Click
         Dim search As String = My.Settings.Search
-        ' The query is appended with no encoding, so spaces or & pass through as typed. For a
+        ' The query is percent-encoded, so spaces, &, # and + reach the engine as typed. For a
         ' prefix P and the text "cats", the target is P followed by "cats".
-        CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).Navigate(search & TextBoxX1.Text)
+        If TabControl1.SelectedTab IsNot Settings Then CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).Navigate(search & Uri.EscapeDataString(TextBoxX1.Text))
     End Sub
 #End Region
 
@@ -357,8 +357,13 @@ Partial Public Class browser
     ''' handler again.
     ''' </summary>
     Private Sub Timer5_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer5.Tick
-        ' The match is an exact string comparison on Url.ToString. Url is Nothing before any page
-        ' has loaded, and this line then throws.
+        ' The Settings tab holds no page, and Url is Nothing before any page has loaded; there is
+        ' then nothing to bookmark.
+        If TabControl1.SelectedTab Is Settings OrElse CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).Url Is Nothing Then
+            Timer5.Stop()
+            Return
+        End If
+        ' The match is an exact string comparison on Url.ToString.
         If BookMarks.ListBox1.Items.Contains(CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).Url.ToString) Then
             Timer5.Stop()
             MsgBox("The Site Is Already Bookmarked", MsgBoxStyle.Information, "Bookmarks")

@@ -1,6 +1,6 @@
 ' Stand-in for the tab control of DevComponents DotNetBar (see DotNetBar.vb): a strip of tabs
 ' drawn above the panel of the selected tab. A click on a tab selects it; a click on its close
-' button raises TabItemClose.
+' button raises TabItemClose with that tab as the sender.
 Namespace DevComponents.DotNetBar
 
     Public Class TabStripActionEventArgs
@@ -9,6 +9,9 @@ Namespace DevComponents.DotNetBar
 
     Public Class TabControlPanel
         Inherits Panel
+
+        ''' <summary>The tab this panel is attached to.</summary>
+        Public Property TabItem As TabItem
     End Class
 
     Public Class TabItem
@@ -25,6 +28,7 @@ Namespace DevComponents.DotNetBar
             End Get
             Set(ByVal value As Control)
                 panel = value
+                If TypeOf value Is TabControlPanel Then CType(value, TabControlPanel).TabItem = Me
                 If Owner IsNot Nothing Then Owner.RecalcLayout()
             End Set
         End Property
@@ -176,9 +180,10 @@ Namespace DevComponents.DotNetBar
             MyBase.OnMouseDown(e)
             For Each pair As KeyValuePair(Of TabItem, Rectangle) In Strip()
                 If pair.Value.Contains(e.Location) Then
-                    SelectedTab = pair.Key
                     If pair.Key.CloseButtonVisible AndAlso CloseBox(pair.Value).Contains(e.Location) Then
-                        RaiseEvent TabItemClose(Me, New TabStripActionEventArgs())
+                        RaiseEvent TabItemClose(pair.Key, New TabStripActionEventArgs())
+                    Else
+                        SelectedTab = pair.Key
                     End If
                     Return
                 End If

@@ -73,6 +73,12 @@ Namespace PageEngine
             client = Nothing
         End Sub
 
+        ''' <summary>A closed page stops loading.</summary>
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            [Stop]()
+            MyBase.Dispose(disposing)
+        End Sub
+
         Private Sub Load(ByVal target As Uri)
             [Stop]()
             client = New WebClient With {.Encoding = System.Text.Encoding.UTF8}

@@ -57,12 +57,24 @@ Public Class BrowserTests
                            window.Button35.PerformClick()
                            Assert.DoesNotContain(added, tabs.Tabs)
                            Assert.DoesNotContain(added.AttachedControl, tabs.Controls.Cast(Of Control)())
+                           Assert.True(added.AttachedControl.IsDisposed)
 
                            Dim first As TabItem = tabs.Tabs(0)
-                           tabs.SelectedTab = first
+                           tabs.SelectedTab = window.Adds
                            Dim width As Integer = Math.Min(200, TextRenderer.MeasureText(first.Text, tabs.Font).Width + 12) + 16
                            Ui.Raise(tabs, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, width - 10, 12, 0))
                            Assert.DoesNotContain(first, tabs.Tabs)
+                           Assert.True(first.AttachedControl.IsDisposed)
+                           Assert.Same(window.Adds, tabs.SelectedTab)
+
+                           window.Settings.Visible = True
+                           window.MenuButton.PerformClick()
+                           Hover(window.Button30)
+                           window.Button35.PerformClick()
+                           Assert.Same(window.Settings, tabs.SelectedTab)
+                           window.ComboBoxEx1.Text = "www.typed.example"
+                           Ui.Raise(window.ComboBoxEx1, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                           window.ButtonX1.PerformClick()
                        End Sub)
     End Sub
 

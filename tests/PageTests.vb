@@ -67,6 +67,11 @@ Public Class PageTests
                            Assert.Equal("titled", window.TabControl1.SelectedTab.Text)
                            Assert.Equal(window.ProgressBarX2.Maximum, window.ProgressBarX2.Value)
                            Assert.True(window.ProgressBarX2.Value > 0)
+                           Ui.Engine(window).Navigate(Ui.Page("behind"))
+                           Ui.OpenSettings(window)
+                           Ui.WaitFor(Function() window.Add.Text = "behind")
+                           Assert.Equal("Settings", window.Settings.Text)
+                           Assert.Equal(page, window.ComboBoxEx1.Text)
                        End Sub)
     End Sub
 
@@ -87,6 +92,10 @@ Public Class PageTests
     <Fact>
     Public Sub BookmarkIsAddedOnceAndAnotherPageShowsTheEmptyIconAgain()
         Ui.WithBrowser(Sub(window)
+                           window.TabControl1.SelectedTab = window.Adds
+                           Ui.WaitFor(Function() window.Adds.Text = "about:Blank")
+                           Ui.Raise(window.Empty, "OnClick")
+                           Ui.WaitFor(Function() Not window.Timer5.Enabled)
                            Dim page As String = Ui.Page("marked")
                            Load(window, page)
                            Assert.Equal("Bookmarks: The Site Is Bookmarked Successfully", Ui.Answering(Sub() Ui.Raise(window.Empty, "OnClick")))
@@ -109,9 +118,9 @@ Public Class PageTests
                            window.RadioButton12.PerformClick()
                            Ui.Raise(window.SwitchButton5, "OnClick")
                            window.TabControl1.SelectedTab = window.Add
-                           window.TextBoxX1.Text = "cats"
+                           window.TextBoxX1.Text = "cats & dogs"
                            window.ButtonX6.PerformClick()
-                           WaitForUrl(window, "http://www.bing.com/search?q=cats")
+                           WaitForUrl(window, "http://www.bing.com/search?q=cats%20%26%20dogs")
                            Dim page As String = Ui.Page("gone")
                            window.ComboBoxEx1.Text = page
                            window.ButtonX7.PerformClick()
