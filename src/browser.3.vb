@@ -143,10 +143,15 @@ Partial Class browser
         My.Forms.History.Show()
     End Sub
 
+    ''' <summary>True when the page, a tab's browser, is in the selected tab.</summary>
+    Private Function InSelectedTab(ByVal page As Object) As Boolean
+        Return CType(page, Control).Parent Is TabControl1.SelectedTab.AttachedControl
+    End Function
+
     Private Sub Loading(ByVal sender As Object, ByVal e As WebBrowserProgressChangedEventArgs)
         ' While a page loads, the refresh button is swapped for the stop button. Done swaps them
         ' back, so these two handlers must stay paired. Both show the selected tab's page alone.
-        If CType(sender, Control).Parent IsNot TabControl1.SelectedTab.AttachedControl Then Return
+        If Not InSelectedTab(sender) Then Return
         ButtonX3.Visible = False
         ButtonX4.Visible = True
         Try
@@ -163,7 +168,7 @@ Partial Class browser
         ' Every tab's browser raises this handler, so the page is the sender. The bookmark indicator,
         ' the refresh and stop buttons and the address box show the selected tab alone, so a page
         ' that completes in another tab leaves them as they are.
-        Dim shown As Boolean = CType(sender, Control).Parent Is TabControl1.SelectedTab.AttachedControl
+        Dim shown As Boolean = InSelectedTab(sender)
         ' The bookmark indicator is only switched to its empty state here, when the loaded URL is
         ' not in the bookmarks list. Nothing in this handler shows the filled icon, so a
         ' bookmarked page keeps whichever icon was already showing.
@@ -171,8 +176,10 @@ Partial Class browser
             Empty.Visible = True
             Full.Visible = False
         End If
-        If shown Then ButtonX3.Visible = True
-        If shown Then ButtonX4.Visible = False
+        If shown Then
+            ButtonX3.Visible = True
+            ButtonX4.Visible = False
+        End If
         ' Every completed load appends its URL to the address dropdown, repeats included. The text
         ' is then set to the final URL, which can differ from what was typed after redirects.
         ComboBoxEx1.Items.Add(CType(sender, WebBrowser).Url.ToString())
