@@ -1,4 +1,0 @@
-Partial Class browser
-    Inherits System.Windows.Forms.Form
-
-End Class
