@@ -273,17 +273,14 @@ Partial Public Class browser
     Private Sub ButtonX17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX17.Click
         ' Every other handler reads Controls(0) of the selected tab, so the WebBrowser must be the
         ' first control added to this panel.
-        Dim t As TabItem = TabControl1.CreateTab("Testing The Speed Please Wait ....")
-        Dim p As TabControlPanel = DirectCast(t.AttachedControl, TabControlPanel)
-        Dim test As New WebBrowser
-        test.Dock = System.Windows.Forms.DockStyle.Fill
-        p.Controls.Add(test)
-        AddHandler test.DocumentCompleted, AddressOf Done
-        AddHandler test.ProgressChanged, AddressOf Loading
-        ' The tab is selected before the next line, because that line reaches the browser through
-        ' SelectedTab.
-        Me.TabControl1.SelectedTab = t
-        CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).Navigate("http://www.speedtest.net")
+        Dim newTab As TabItem = TabControl1.CreateTab("Testing The Speed Please Wait ....")
+        Dim browserControl As New WebBrowser
+        browserControl.Dock = System.Windows.Forms.DockStyle.Fill
+        newTab.AttachedControl.Controls.Add(browserControl)
+        AddHandler browserControl.DocumentCompleted, AddressOf Done
+        AddHandler browserControl.ProgressChanged, AddressOf Loading
+        Me.TabControl1.SelectedTab = newTab
+        browserControl.Navigate("http://www.speedtest.net")
     End Sub
 
 #End Region
@@ -321,10 +318,9 @@ Partial Public Class browser
 #Region "Search"
 
     Private Sub ButtonX6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX6.Click
-        Dim search As String = My.Settings.Search
         ' The query is percent-encoded, so spaces, &, # and + reach the engine as typed. For a
         ' prefix P and the text "cats", the target is P followed by "cats".
-        If TabControl1.SelectedTab IsNot Settings Then CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).Navigate(search & Uri.EscapeDataString(TextBoxX1.Text))
+        If TabControl1.SelectedTab IsNot Settings Then CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).Navigate(My.Settings.Search & Uri.EscapeDataString(TextBoxX1.Text))
     End Sub
 #End Region
 

@@ -72,10 +72,9 @@ Partial Class browser
         ' The new tab starts blank and becomes the selected tab. The address box is cleared so it
         ' does not show the previous tab's URL.
         Dim newTab As DevComponents.DotNetBar.TabItem = TabControl1.CreateTab("about:Blank")
-        Dim tabPanel As DevComponents.DotNetBar.TabControlPanel = CType(newTab.AttachedControl, DevComponents.DotNetBar.TabControlPanel)
         Dim browserControl As New WebBrowser()
         browserControl.Dock = DockStyle.Fill
-        tabPanel.Controls.Add(browserControl)
+        newTab.AttachedControl.Controls.Add(browserControl)
         TabControl1.SelectedTab = newTab
         ComboBoxEx1.Text = ""
     End Sub
@@ -228,10 +227,9 @@ Partial Class browser
 
     Private Sub Button7_Click_1(ByVal sender As Object, ByVal e As EventArgs)
         Dim newTab As DevComponents.DotNetBar.TabItem = TabControl1.CreateTab("about:Blank")
-        Dim tabPanel As DevComponents.DotNetBar.TabControlPanel = CType(newTab.AttachedControl, DevComponents.DotNetBar.TabControlPanel)
         Dim browserControl As New WebBrowser()
         browserControl.Dock = DockStyle.Fill
-        tabPanel.Controls.Add(browserControl)
+        newTab.AttachedControl.Controls.Add(browserControl)
         TabControl1.SelectedTab = newTab
         ComboBoxEx1.Text = ""
     End Sub
@@ -263,16 +261,15 @@ Partial Class browser
         ' The placeholder title remains until the first completed load replaces it with the
         ' document title.
         Dim newTab As DevComponents.DotNetBar.TabItem = TabControl1.CreateTab("Testing The Speed Please Wait ....")
-        Dim tabPanel As DevComponents.DotNetBar.TabControlPanel = CType(newTab.AttachedControl, DevComponents.DotNetBar.TabControlPanel)
         Dim browserControl As New WebBrowser()
         browserControl.Dock = DockStyle.Fill
-        tabPanel.Controls.Add(browserControl)
+        newTab.AttachedControl.Controls.Add(browserControl)
         AddHandler browserControl.DocumentCompleted, AddressOf Done
         AddHandler browserControl.ProgressChanged, AddressOf Loading
         TabControl1.SelectedTab = newTab
         ' Navigation starts right after the tab is selected, so this tab is the one that the
-        ' progress and completion handlers read.
-        CType(TabControl1.SelectedTab.AttachedControl.Controls(0), WebBrowser).Navigate("http://www.speedtest.net")
+        ' progress and completion handlers show.
+        browserControl.Navigate("http://www.speedtest.net")
     End Sub
 
     Private Sub Button15_Click_2(ByVal sender As Object, ByVal e As EventArgs)
@@ -282,10 +279,9 @@ Partial Class browser
 
     Private Sub Button7_Click_2(ByVal sender As Object, ByVal e As EventArgs)
         Dim newTab As DevComponents.DotNetBar.TabItem = TabControl1.CreateTab("about:Blank")
-        Dim tabPanel As DevComponents.DotNetBar.TabControlPanel = CType(newTab.AttachedControl, DevComponents.DotNetBar.TabControlPanel)
         Dim browserControl As New WebBrowser()
         browserControl.Dock = DockStyle.Fill
-        tabPanel.Controls.Add(browserControl)
+        newTab.AttachedControl.Controls.Add(browserControl)
         TabControl1.SelectedTab = newTab
         ComboBoxEx1.Text = ""
     End Sub
@@ -466,10 +462,9 @@ Partial Class browser
 
     Private Sub Button32_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button32.Click
         Dim newTab As DevComponents.DotNetBar.TabItem = TabControl1.CreateTab("about:Blank")
-        Dim tabPanel As DevComponents.DotNetBar.TabControlPanel = CType(newTab.AttachedControl, DevComponents.DotNetBar.TabControlPanel)
         Dim browserControl As New WebBrowser()
         browserControl.Dock = DockStyle.Fill
-        tabPanel.Controls.Add(browserControl)
+        newTab.AttachedControl.Controls.Add(browserControl)
         AddHandler browserControl.DocumentCompleted, AddressOf Done
         AddHandler browserControl.ProgressChanged, AddressOf Loading
         TabControl1.SelectedTab = newTab

@@ -12,15 +12,13 @@ Partial Public Class browser
             Timer1.Stop()
             ' A fresh "+" tab is added before the selected one is renamed, so there is always a
             ' "+" tab to click. Its close button is hidden so it cannot be closed away.
-            Dim tap As DevComponents.DotNetBar.TabItem = TabControl1.CreateTab("+")
-            tap.CloseButtonVisible = False
+            Dim plusTab As DevComponents.DotNetBar.TabItem = TabControl1.CreateTab("+")
+            plusTab.CloseButtonVisible = False
             TabControl1.SelectedTab.Text = "about:Blank"
             TabControl1.SelectedTab.CloseButtonVisible = True
-            ' The CType throws if the selected tab's attached control is not a TabControlPanel.
-            Dim tabcontrol As DevComponents.DotNetBar.TabControlPanel = CType(TabControl1.SelectedTab.AttachedControl, DevComponents.DotNetBar.TabControlPanel)
             Dim browser As New WebBrowser
             browser.Dock = DockStyle.Fill
-            tabcontrol.Controls.Add(browser)
+            TabControl1.SelectedTab.AttachedControl.Controls.Add(browser)
             ' Every browser tab is wired to the same Done and Loading handlers, so those handlers
             ' must use the sender to tell tabs apart.
             AddHandler browser.DocumentCompleted, AddressOf Done
@@ -49,10 +47,9 @@ Partial Public Class browser
 
         If TabControl1.SelectedTab.Text = "about:Blank" Then ' Frist clac on +tap then create new tap with empty text
             ' This gives the first blank tab the same browser setup that Timer1 gives later tabs.
-            Dim tabcontrol As DevComponents.DotNetBar.TabControlPanel = CType(TabControl1.SelectedTab.AttachedControl, DevComponents.DotNetBar.TabControlPanel)
             Dim browser As New WebBrowser
             browser.Dock = DockStyle.Fill
-            tabcontrol.Controls.Add(browser)
+            TabControl1.SelectedTab.AttachedControl.Controls.Add(browser)
             AddHandler browser.DocumentCompleted, AddressOf Done
             AddHandler browser.ProgressChanged, AddressOf Loading
             browser.ScriptErrorsSuppressed = True
