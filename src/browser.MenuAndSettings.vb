@@ -3,7 +3,7 @@ Imports DevComponents.DotNetBar
 Partial Public Class browser
     Inherits System.Windows.Forms.Form
 
-#Region "Colors For Buttons"
+#Region "Start Menu And Home Page"
 
     ''' <summary>
     ''' Each MouseMove changes at most one panel, the first match in this order. Because moves
@@ -204,7 +204,7 @@ Partial Public Class browser
     End Sub
 #End Region
 
-#Region "Colors For Buttons Notes"
+#Region "Search Engines And Notes"
 
     Private Sub RadioButton14_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton14.CheckedChanged
         ' CheckedChanged also fires on the button being unchecked, so only the newly checked one
@@ -285,7 +285,7 @@ Partial Public Class browser
 
 #End Region
 
-#Region "Menu Notes Button Switch"
+#Region "Search Mode Switch"
 
     Private Sub SwitchButton5_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SwitchButton5.ValueChanged
         ' On gives search mode, with the address box at 446 px. The 241 px freed from the 687 px
@@ -333,7 +333,7 @@ Partial Public Class browser
 
 #End Region
 
-#Region "ClearAll"
+#Region "Clear History"
     Private Sub ButtonX15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX15.Click
         ' Only the items in History's ListBox1 are removed.
         History.ListBox1.Items.Clear()

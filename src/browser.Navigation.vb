@@ -343,7 +343,7 @@ Partial Class browser
     ''' <summary>
     ''' A click on the form itself closes any open submenu but leaves the start menu as it is.
     ''' </summary>
-    Private Sub Form1_click(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Click
+    Private Sub browser_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Click
         Garmetra_CLose.Visible = False
         Garmetra_New.Visible = False
         Garmetra_Features.Visible = False
