@@ -1,4 +1,4 @@
-''' <summary>The jobs of the browser window: start, tabs, windows, start menu and settings.</summary>
+''' <summary>The browser window: start, tabs, windows, start menu and settings.</summary>
 Public Class BrowserTests
     Private Shared ReadOnly Moved As New MouseEventArgs(MouseButtons.None, 0, 5, 5, 0)
 

@@ -1,4 +1,4 @@
-''' <summary>The jobs that load pages, through the page engine as the browser window joins it.</summary>
+''' <summary>Loading pages, through the page engine as the browser window joins it.</summary>
 Public Class PageTests
     Private Shared Sub Load(ByVal window As browser, ByVal address As String)
         window.ComboBoxEx1.Text = address

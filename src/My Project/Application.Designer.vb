@@ -1,6 +1,6 @@
 Namespace My
 
-    'The start: the browser window is the main form, and My.Settings is saved on exit.
+    'The browser window is the main form, and My.Settings is saved on exit.
     Partial Friend Class MyApplication
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
